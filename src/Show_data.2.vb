@@ -10,16 +10,22 @@ Partial Public Class Show_data
     ''' <summary>
     ''' At class level, Dim makes these fields Private. Their New initializers run when the window
     ''' is constructed, before the body of Sub New calls InitializeComponent, so the print objects
-    ''' exist before any control is built.
+    ''' exist before any control is built. The PrintDocument is declared WithEvents, with its
+    ''' own New, in Show_data.vb.
     ''' </summary>
     Dim PrtSetupDB As New PrintDialog
-    Dim PrtDocument As New System.Drawing.Printing.PrintDocument
     Dim PageSetupDB As New PageSetupDialog
     Dim PrintPreviewDB As New PrintPreviewDialog
     ''' <summary>
     ''' A fresh default printer settings object held for the life of the window.
     ''' </summary>
     Private PrinterSettings As New System.Drawing.Printing.PrinterSettings
+    ''' <summary>
+    ''' The last row click's head, chest and body codes, ytb word position and row index, written
+    ''' by ListBox1_MouseClick in Show_data.4.vb.
+    ''' </summary>
+    Dim cabeça_child, peito_child, corpo_child As String
+    Dim ytb, position As Integer
 
 #End Region
 

@@ -12,9 +12,10 @@ Partial Public Class Show_data
     ''' <summary>
     ''' Printing or previewing raises PrintPage once per page and keeps going while the handler sets
     ''' HasMorePages to True. Handles clauses on this field follow whichever PrintDocument is
-    ''' currently assigned to it.
+    ''' currently assigned to it. New creates it with the window, so Button2_Click can hand it to
+    ''' the preview.
     ''' </summary>
-    Private WithEvents PrtDocument As PrintDocument
+    Private WithEvents PrtDocument As New PrintDocument
 
     ''' <summary>
     ''' Disposing an IContainer disposes every component that was added to it.
