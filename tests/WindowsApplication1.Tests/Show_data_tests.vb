@@ -45,6 +45,13 @@ Public Class Show_data_tests
         Click_at(New Point(r.X + 5, r.Y + r.Height \ 2))
     End Sub
 
+    ' Opens a forecast of the one row, clicks it and returns the code in TextBox1.
+    Private Function Code_of(ByVal row As String) As String
+        Open(row)
+        Click_row(0)
+        Return form.TextBox1.Text
+    End Function
+
     Private Function Pictures_shown() As String()
         Return form.GroupBox21.Controls.OfType(Of PictureBox)().Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
     End Function
@@ -176,9 +183,7 @@ Public Class Show_data_tests
     <InlineData("25% male >> - purple - normal", "RRiiPPGGoo")>
     <InlineData("25% >> red - purple - normal", "")>
     Public Sub Head_takes_the_first_colour_after_the_marks_and_Y_for_a_female(ByVal row As String, ByVal code As String)
-        Open(row)
-        Click_row(0)
-        Assert.Equal(code, form.TextBox1.Text)
+        Assert.Equal(code, Code_of(row))
     End Sub
 
     <Theory>
@@ -186,9 +191,7 @@ Public Class Show_data_tests
     <InlineData("25% male >> red - lilac - normal", "ll")>
     <InlineData("25% male >> red - normal", "ll")>
     Public Sub Chest_reads_purple_white_and_lilac(ByVal row As String, ByVal chest As String)
-        Open(row)
-        Click_row(0)
-        Assert.Equal(chest, form.TextBox1.Text.Substring(4, 2))
+        Assert.Equal(chest, Code_of(row).Substring(4, 2))
     End Sub
 
     <Theory>
@@ -203,9 +206,7 @@ Public Class Show_data_tests
     <InlineData("25% female >> red - purple - yellow", "IYoo")>
     <InlineData("25% male >> red - purple - yellow", "GIoo")>
     Public Sub Body_reads_the_longest_phrase_first(ByVal row As String, ByVal body As String)
-        Open(row)
-        Click_row(0)
-        Assert.Equal(body, form.TextBox1.Text.Substring(6))
+        Assert.Equal(body, Code_of(row).Substring(6))
     End Sub
 
     <Theory>
@@ -214,8 +215,7 @@ Public Class Show_data_tests
     <InlineData("25% female >> orange - purple - blue", "RYooPPGYmm")>
     <InlineData("25% female >> red - purple - df yellow", Nothing)>
     Public Sub Picture_is_the_one_named_by_the_code_with_oo_for_ii_and_mm(ByVal row As String, ByVal picture As String)
-        Open(row)
-        Click_row(0)
+        Code_of(row)
         Assert.Equal(If(picture Is Nothing, New String() {}, New String() {picture}), Pictures_shown())
     End Sub
 
