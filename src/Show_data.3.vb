@@ -1,8 +1,8 @@
 ' Builds a breeding report in TextBox2 when the form loads, from shared values for the pairing,
 ' each parent's colours and the results, followed by every item in ListBox1. The buttons then work
 ' from that text: one hides the form, one saves it to a .txt file, one previews and prints it, and
-' one opens Gene_help. Printing depends on Button2_Click filling the shared stringToPrint before
-' the preview opens, because PrtDocument_PrintPage shortens that string as each page is drawn.
+' one opens Gene_help. PrtDocument_PrintPage shortens the shared stringToPrint as each page is
+' drawn, so PrtDocument_BeginPrint fills it again before each print run.
 Partial Public Class Show_data
     Inherits System.Windows.Forms.Form
 
@@ -45,6 +45,8 @@ Partial Public Class Show_data
                 Next
             Catch
                 MsgBox("Error writing file.", MsgBoxStyle.Critical)
+                stream.Close()
+                Exit Sub
             End Try
             stream.Close()
             MsgBox("Text saved to " & diag.FileName, MsgBoxStyle.Information)
@@ -67,6 +69,12 @@ Partial Public Class Show_data
         ' The help window's button takes its caption from the shared close_word.
         help.Button1.Text = close_word
         help.Show()
+    End Sub
+
+    Private Sub PrtDocument_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrtDocument.BeginPrint
+        ' Each page drawn removes text from the shared stringToPrint, and the preview has drawn
+        ' them all, so every run, the preview's and its print button's, starts from the whole text.
+        stringToPrint = TextBox2.Text + vbCrLf + ListBox1.Text
     End Sub
 
     ''' <summary>

@@ -200,11 +200,13 @@ Partial Public Class Show_data
                     If Serial_2_1 <> 0 Then
 
                     Else
-                        ' Only a non-female gets IIoo here. For a female, corpo_child still holds
-                        ' IImm from the step above, whether or not this search matches.
+                        ' A non-female gets IIoo here and a female the yellow code IYoo.
                         Serial_2_1 = InStr(1, TextBox3.Text, "- " & df_word & " " & yellow_word)
                         If Serial_1 = 0 Then
                             corpo_child = "IIoo"
+                        End If
+                        If Serial_1 <> 0 Then
+                            corpo_child = "IYoo"
                         End If
                         If Serial_2_1 <> 0 Then
 

@@ -152,13 +152,22 @@ Public Class Show_data_tests
     End Sub
 
     <Fact>
-    Public Sub Print_draws_a_long_report_on_several_pages_until_nothing_is_left()
+    Public Sub Print_draws_a_long_report_on_several_pages_in_the_preview_and_again_from_it()
         Open(Enumerable.Range(1, 150).Select(Function(i) i & "% male >> red - purple - normal").ToArray())
-        Dim pages As Integer = 0
+        Dim pages As Integer = 0, preview_pages As Integer = 0
         Dim document As Printing.PrintDocument = GetType(Show_data).GetProperty("PrtDocument", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
         AddHandler document.PrintPage, Sub() pages += 1
         Answering(Sub(f) If TypeOf f Is PrintPreviewDialog Then f.Close(), Sub() form.Button2.PerformClick())
-        Assert.True(pages > 1, pages & " page(s)")
+        preview_pages = pages
+        ' As the preview's print button does, prints the document once more; onto pictures, not paper.
+        document.PrintController = New Printing.PreviewPrintController()
+        document.Print()
+        ' Mono leaves the hidden print status window open; it would answer the next test's timer.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot form).ToArray()
+            f.Dispose()
+        Next
+        Assert.True(preview_pages > 1, preview_pages & " page(s)")
+        Assert.Equal(2 * preview_pages, pages)
         Assert.Equal("", stringToPrint)
     End Sub
 
@@ -200,7 +209,7 @@ Public Class Show_data_tests
     <InlineData("25% female >> red - purple - sf yellow blue", "GImm")>
     <InlineData("25% male >> red - purple - df yellow blue", "IImm")>
     <InlineData("25% male >> red - purple - df yellow", "IIoo")>
-    <InlineData("25% female >> red - purple - df yellow", "IImm")>
+    <InlineData("25% female >> red - purple - df yellow", "IYoo")>
     <InlineData("25% male >> red - purple - sf yellow", "GIoo")>
     <InlineData("25% female >> red - purple - yellow blue", "IYmm")>
     <InlineData("25% female >> red - purple - yellow", "IYoo")>
@@ -213,10 +222,10 @@ Public Class Show_data_tests
     <InlineData("25% male >> orange - purple - sf yellow blue", "RRooPPGImm")>
     <InlineData("25% male >> black - lilac - df yellow blue", "bboollIImm")>
     <InlineData("25% female >> orange - purple - blue", "RYooPPGYmm")>
-    <InlineData("25% female >> red - purple - df yellow", Nothing)>
+    <InlineData("25% female >> red - purple - df yellow", "RYooPPIYoo")>
     Public Sub Picture_is_the_one_named_by_the_code_with_oo_for_ii_and_mm(ByVal row As String, ByVal picture As String)
         Code_of(row)
-        Assert.Equal(If(picture Is Nothing, New String() {}, New String() {picture}), Pictures_shown())
+        Assert.Equal(New String() {picture}, Pictures_shown())
     End Sub
 
 End Class
