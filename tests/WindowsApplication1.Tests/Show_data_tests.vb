@@ -154,11 +154,11 @@ Public Class Show_data_tests
     <Fact>
     Public Sub Print_draws_a_long_report_on_several_pages_in_the_preview_and_again_from_it()
         Open(Enumerable.Range(1, 150).Select(Function(i) i & "% male >> red - purple - normal").ToArray())
-        Dim pages As Integer = 0, preview_pages As Integer = 0
+        Dim pages As Integer = 0
         Dim document As Printing.PrintDocument = GetType(Show_data).GetProperty("PrtDocument", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
         AddHandler document.PrintPage, Sub() pages += 1
         Answering(Sub(f) If TypeOf f Is PrintPreviewDialog Then f.Close(), Sub() form.Button2.PerformClick())
-        preview_pages = pages
+        Dim preview_pages As Integer = pages
         ' As the preview's print button does, prints the document once more; onto pictures, not paper.
         document.PrintController = New Printing.PreviewPrintController()
         document.Print()
