@@ -22,7 +22,7 @@ Partial Public Class Show_data
     Private PrinterSettings As New System.Drawing.Printing.PrinterSettings
     ''' <summary>
     ''' The last row click's head, chest and body codes, ytb word position and row index, written
-    ''' by ListBox1_MouseClick in Show_data.4.vb.
+    ''' by ListBox1_MouseClick in Show_data.RowClick.vb.
     ''' </summary>
     Dim cabeça_child, peito_child, corpo_child As String
     Dim ytb, position As Integer
