@@ -15,14 +15,14 @@ Partial Public Class Show_data
     ''' </summary>
     Private Sub ListBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseClick
         Dim gm As System.Drawing.Graphics
-        Dim toOwd As String
+        Dim row_tooltip As String
         Dim mp As System.Drawing.Point
         Dim TheSelectedIndex As Integer
-        Dim Serial_1 As Integer
-        Dim Serial_2 As Integer
-        Dim Serial_2_1 As Integer
-        Dim Serial_2_2 As Integer
-        Dim Serial_3 As Integer
+        Dim female_pos As Integer
+        Dim head_pos As Integer
+        Dim body_pos As Integer
+        Dim male_pos As Integer
+        Dim chest_pos As Integer
         ' MousePosition is in screen coordinates, but IndexFromPoint needs client coordinates.
         ' IndexFromPoint returns -1 when the point is on no item, for example below the last row.
         mp = ListBox1.PointToClient(MousePosition)
@@ -30,11 +30,11 @@ Partial Public Class Show_data
         If TheSelectedIndex > -1 Then
             ' ListBox2 is read at the same index as ListBox1, so it must hold an entry at every
             ' index ListBox1 has; a shorter ListBox2 makes this indexer throw.
-            toOwd = ListBox2.Items(TheSelectedIndex).ToString
+            row_tooltip = ListBox2.Items(TheSelectedIndex).ToString
             gm = ListBox1.CreateGraphics
             ' The tooltip is set on the whole ListBox1 control, so it shows the last clicked row's
             ' ListBox2 text wherever the pointer rests on the list.
-            ToolTip1.SetToolTip(ListBox1, toOwd)
+            ToolTip1.SetToolTip(ListBox1, row_tooltip)
             gm.Dispose()
             ' TextBox3 holds the text that every search below reads.
             TextBox3.Text = ListBox1.Items(TheSelectedIndex)
@@ -47,11 +47,11 @@ Partial Public Class Show_data
             TextBox3.Text = ""
         End If
         ' InStr returns the 1-based position of the word, or 0 when it is absent; only zero versus
-        ' non-zero is used. Serial_1 marks a female and decides every Y letter below.
-        Serial_1 = InStr(1, TextBox3.Text, female_word)
+        ' non-zero is used. female_pos marks a female and decides every Y letter below.
+        female_pos = InStr(1, TextBox3.Text, female_word)
         ' The male word must follow a space. The code is written to TextBox1 only when this search
         ' or the female search finds something.
-        Serial_2_2 = InStr(1, TextBox3.Text, " " & male_word)
+        male_pos = InStr(1, TextBox3.Text, " " & male_word)
         ' ytb keeps the position of the ytb word; Label3 shows that word only when it is present.
         ytb = InStr(1, TextBox3.Text, ytb_word)
         If ytb <> 0 Then
@@ -63,70 +63,70 @@ Partial Public Class Show_data
         ' Each head level assigns its code before testing its own search. A hit keeps that level's
         ' code, and a miss lets the next level overwrite it. A female gets Y as the second letter:
         ' female text with '>> ' and the red word gives RYoo, and a male gives RRoo.
-        Serial_2 = InStr(1, TextBox3.Text, ">> " & red_word)
-        If Serial_1 = 0 Then
+        head_pos = InStr(1, TextBox3.Text, ">> " & red_word)
+        If female_pos = 0 Then
             cabeça_child = "RRoo"
         End If
-        If Serial_1 <> 0 Then
+        If female_pos <> 0 Then
             cabeça_child = "RYoo"
         End If
         ' The empty Then branch ends the cascade on a hit, leaving the code just assigned.
-        If Serial_2 <> 0 Then
+        If head_pos <> 0 Then
 
         Else
-            Serial_2 = InStr(1, TextBox3.Text, ">> " & black_word)
-            If Serial_1 = 0 Then
+            head_pos = InStr(1, TextBox3.Text, ">> " & black_word)
+            If female_pos = 0 Then
                 cabeça_child = "bboo"
             End If
-            If Serial_1 <> 0 Then
+            If female_pos <> 0 Then
                 cabeça_child = "bYoo"
             End If
-            If Serial_2 <> 0 Then
+            If head_pos <> 0 Then
 
             Else
-                Serial_2 = InStr(1, TextBox3.Text, ">> " & orange_word)
-                If Serial_1 = 0 Then
+                head_pos = InStr(1, TextBox3.Text, ">> " & orange_word)
+                If female_pos = 0 Then
                     cabeça_child = "RRii"
                 End If
-                If Serial_1 <> 0 Then
+                If female_pos <> 0 Then
                     cabeça_child = "RYii"
                 End If
-                If Serial_2 <> 0 Then
+                If head_pos <> 0 Then
 
                 Else
                     ' These three levels look for the ytb word between '>> ' and the colour,
                     ' because '>> ' plus red_word does not match '>> ytb red'. They give the same
                     ' head codes as the plain colours.
-                    Serial_2 = InStr(1, TextBox3.Text, ">> " & ytb_word & " " & red_word)
-                    If Serial_1 = 0 Then
+                    head_pos = InStr(1, TextBox3.Text, ">> " & ytb_word & " " & red_word)
+                    If female_pos = 0 Then
                         cabeça_child = "RRoo"
                     End If
-                    If Serial_1 <> 0 Then
+                    If female_pos <> 0 Then
                         cabeça_child = "RYoo"
                     End If
-                    If Serial_2 <> 0 Then
+                    If head_pos <> 0 Then
 
                     Else
-                        Serial_2 = InStr(1, TextBox3.Text, ">> " & ytb_word & " " & black_word)
-                        If Serial_1 = 0 Then
+                        head_pos = InStr(1, TextBox3.Text, ">> " & ytb_word & " " & black_word)
+                        If female_pos = 0 Then
                             cabeça_child = "bboo"
                         End If
-                        If Serial_1 <> 0 Then
+                        If female_pos <> 0 Then
                             cabeça_child = "bYoo"
                         End If
-                        If Serial_2 <> 0 Then
+                        If head_pos <> 0 Then
 
                         Else
-                            Serial_2 = InStr(1, TextBox3.Text, ">> " & ytb_word & " " & orange_word)
-                            If Serial_1 = 0 Then
+                            head_pos = InStr(1, TextBox3.Text, ">> " & ytb_word & " " & orange_word)
+                            If female_pos = 0 Then
                                 cabeça_child = "RRii"
                             End If
-                            If Serial_1 <> 0 Then
+                            If female_pos <> 0 Then
                                 cabeça_child = "RYii"
                             End If
                             ' Last head level: hit or miss, RRii or RYii remains, so text with no
                             ' head colour at all ends with this orange code.
-                            If Serial_2 <> 0 Then
+                            If head_pos <> 0 Then
 
                             Else
 
@@ -141,19 +141,19 @@ Partial Public Class Show_data
         End If
         ' The chest uses the same assign-then-test cascade with no sex letter: purple gives PP,
         ' white ww and lilac ll. ll also stays when none of the three words follows '- '.
-        Serial_3 = InStr(1, TextBox3.Text, "- " & purple_word)
+        chest_pos = InStr(1, TextBox3.Text, "- " & purple_word)
         peito_child = "PP"
-        If Serial_3 <> 0 Then
+        If chest_pos <> 0 Then
 
         Else
-            Serial_3 = InStr(1, TextBox3.Text, "- " & white_word)
+            chest_pos = InStr(1, TextBox3.Text, "- " & white_word)
             peito_child = "ww"
-            If Serial_3 <> 0 Then
+            If chest_pos <> 0 Then
 
             Else
-                Serial_3 = InStr(1, TextBox3.Text, "- " & lilac_word)
+                chest_pos = InStr(1, TextBox3.Text, "- " & lilac_word)
                 peito_child = "ll"
-                If Serial_3 <> 0 Then
+                If chest_pos <> 0 Then
 
                 Else
 
@@ -165,73 +165,73 @@ Partial Public Class Show_data
         ' The body cascade reads plain blue as GGmm or GYmm. Longer phrases are tested before
         ' their prefixes: '- df yellow' lies inside '- df yellow blue', so testing it first would
         ' read a df yellow blue bird as IIoo.
-        Serial_2_1 = InStr(1, TextBox3.Text, "- " & blue_word)
-        If Serial_1 = 0 Then
+        body_pos = InStr(1, TextBox3.Text, "- " & blue_word)
+        If female_pos = 0 Then
             corpo_child = "GGmm"
         End If
-        If Serial_1 <> 0 Then
+        If female_pos <> 0 Then
             corpo_child = "GYmm"
         End If
-        If Serial_2_1 <> 0 Then
+        If body_pos <> 0 Then
 
         Else
             ' Reached only when '- ' plus blue_word is absent; normal gives GGoo or GYoo,
             ' overwriting the blue code.
-            Serial_2_1 = InStr(1, TextBox3.Text, "- " & normal_word)
+            body_pos = InStr(1, TextBox3.Text, "- " & normal_word)
 
-            If Serial_1 = 0 Then
+            If female_pos = 0 Then
                 corpo_child = "GGoo"
             End If
-            If Serial_1 <> 0 Then
+            If female_pos <> 0 Then
                 corpo_child = "GYoo"
             End If
-            If Serial_2_1 <> 0 Then
+            If body_pos <> 0 Then
 
             Else
                 ' The sf and df yellow blue steps assign without a sex letter, so a female match
                 ' here also gives GImm or IImm.
-                Serial_2_1 = InStr(1, TextBox3.Text, "- " & sf_word & " " & yellow_word & " " & blue_word)
+                body_pos = InStr(1, TextBox3.Text, "- " & sf_word & " " & yellow_word & " " & blue_word)
                 corpo_child = "GImm"
-                If Serial_2_1 <> 0 Then
+                If body_pos <> 0 Then
 
                 Else
-                    Serial_2_1 = InStr(1, TextBox3.Text, "- " & df_word & " " & yellow_word & " " & blue_word)
+                    body_pos = InStr(1, TextBox3.Text, "- " & df_word & " " & yellow_word & " " & blue_word)
                     corpo_child = "IImm"
-                    If Serial_2_1 <> 0 Then
+                    If body_pos <> 0 Then
 
                     Else
                         ' A non-female gets IIoo here and a female the yellow code IYoo.
-                        Serial_2_1 = InStr(1, TextBox3.Text, "- " & df_word & " " & yellow_word)
-                        If Serial_1 = 0 Then
+                        body_pos = InStr(1, TextBox3.Text, "- " & df_word & " " & yellow_word)
+                        If female_pos = 0 Then
                             corpo_child = "IIoo"
                         End If
-                        If Serial_1 <> 0 Then
+                        If female_pos <> 0 Then
                             corpo_child = "IYoo"
                         End If
-                        If Serial_2_1 <> 0 Then
+                        If body_pos <> 0 Then
 
                         Else
-                            Serial_2_1 = InStr(1, TextBox3.Text, "- " & sf_word & " " & yellow_word)
+                            body_pos = InStr(1, TextBox3.Text, "- " & sf_word & " " & yellow_word)
                             corpo_child = "GIoo"
-                            If Serial_2_1 <> 0 Then
+                            If body_pos <> 0 Then
 
                             Else
                                 ' The last two steps change the code only for a female, to IYmm
                                 ' and then IYoo; a non-female keeps GIoo from the sf yellow step.
                                 ' With no body word at all, a female ends with IYoo and a male
                                 ' with GIoo.
-                                Serial_2_1 = InStr(1, TextBox3.Text, "- " & yellow_word & " " & blue_word)
-                                If Serial_1 <> 0 Then
+                                body_pos = InStr(1, TextBox3.Text, "- " & yellow_word & " " & blue_word)
+                                If female_pos <> 0 Then
                                     corpo_child = "IYmm"
                                 End If
-                                If Serial_2_1 <> 0 Then
+                                If body_pos <> 0 Then
 
                                 Else
-                                    Serial_2_1 = InStr(1, TextBox3.Text, "- " & yellow_word)
-                                    If Serial_1 <> 0 Then
+                                    body_pos = InStr(1, TextBox3.Text, "- " & yellow_word)
+                                    If female_pos <> 0 Then
                                         corpo_child = "IYoo"
                                     End If
-                                    If Serial_2_1 <> 0 Then
+                                    If body_pos <> 0 Then
 
                                     Else
 
@@ -253,7 +253,7 @@ Partial Public Class Show_data
         ' Head, chest and body are assigned on every path above, so the code is always four plus
         ' two plus four letters. For example, male text with '>> black', '- purple' and '- blue'
         ' gives bboo + PP + GGmm = bbooPPGGmm.
-        If Serial_2_2 <> 0 Or Serial_1 <> 0 Then
+        If male_pos <> 0 Or female_pos <> 0 Then
 
             TextBox1.Text = cabeça_child & peito_child & corpo_child
         Else
