@@ -35,8 +35,8 @@ Module Shared_data
     Public corpo_f As String = ""
 
     ' Button2_Click sets stringToPrint and PrtDocument_PrintPage shortens it page by page;
-    ' Button3_Click keeps its copy of the report in asa.
+    ' Button3_Click keeps its copy of the report in stringToSave.
     Public stringToPrint As String = ""
-    Public asa As String = ""
+    Public stringToSave As String = ""
 
 End Module

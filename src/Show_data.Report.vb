@@ -6,7 +6,7 @@
 Partial Public Class Show_data
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Hiding keeps this instance and its built report in memory instead of disposing it.
         Me.Hide()
     End Sub
@@ -119,7 +119,7 @@ Partial Public Class Show_data
         TextBox2.Text = TextBox2.Text + vbCrLf
         ' List items are added in list order, each followed by CR LF. An empty list adds nothing.
         For count = 0 To ListBox1.Items.Count - 1
-            TextBox2.Text = TextBox2.Text & Me.ListBox1.Items(count) & Chr(13) & Chr(10)
+            TextBox2.Text = TextBox2.Text & Me.ListBox1.Items(count) & vbCrLf
         Next
     End Sub
 End Class
