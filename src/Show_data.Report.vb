@@ -35,8 +35,7 @@ Partial Public Class Show_data
                 Exit Sub
             End Try
             Try
-                asa = ""
-                asa = TextBox2.Text
+                stringToSave = TextBox2.Text
                 Dim i As Integer
                 ' Writes one byte per character, using its Asc code; for example, "Ab" is written
                 ' as 65 then 98.
@@ -86,10 +85,10 @@ Partial Public Class Show_data
         Dim lineNumber As Integer, characterNumber As Integer
 
         ' Determine how many characters can be printed given the font and size of the drawing area.
-        ev.Graphics.MeasureString(stringToPrint, Me.Font, CType(ev.MarginBounds.Size, SizeF), StringFormat.GenericTypographic, characterNumber, lineNumber)
+        ev.Graphics.MeasureString(stringToPrint, Me.Font, ev.MarginBounds.Size, StringFormat.GenericTypographic, characterNumber, lineNumber)
 
         ' Draw the characters that can be printed in that area.
-        ev.Graphics.DrawString(stringToPrint, Me.Font, Brushes.Black, CType(ev.MarginBounds, RectangleF), StringFormat.GenericTypographic)
+        ev.Graphics.DrawString(stringToPrint, Me.Font, Brushes.Black, ev.MarginBounds, StringFormat.GenericTypographic)
 
         ' Cut the string to get rid of the text that's been sent to the printer.
         stringToPrint = stringToPrint.Substring(characterNumber)
