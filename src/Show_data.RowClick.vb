@@ -14,7 +14,6 @@ Partial Public Class Show_data
     ''' clicked row's text.
     ''' </summary>
     Private Sub ListBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseClick
-        Dim gm As System.Drawing.Graphics
         Dim row_tooltip As String
         Dim mp As System.Drawing.Point
         Dim TheSelectedIndex As Integer
@@ -31,11 +30,9 @@ Partial Public Class Show_data
             ' ListBox2 is read at the same index as ListBox1, so it must hold an entry at every
             ' index ListBox1 has; a shorter ListBox2 makes this indexer throw.
             row_tooltip = ListBox2.Items(TheSelectedIndex).ToString
-            gm = ListBox1.CreateGraphics
             ' The tooltip is set on the whole ListBox1 control, so it shows the last clicked row's
             ' ListBox2 text wherever the pointer rests on the list.
             ToolTip1.SetToolTip(ListBox1, row_tooltip)
-            gm.Dispose()
             ' TextBox3 holds the text that every search below reads.
             TextBox3.Text = ListBox1.Items(TheSelectedIndex)
             ' position is computed again from the same point, so it equals TheSelectedIndex.
